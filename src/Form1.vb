@@ -82,6 +82,12 @@ Error_Handler:
         If opt_Option_2.Checked = True Then
             MsgBox("Number too large" & vbCrLf & "Maximum Number: 802,032,351,030,850", MsgBoxStyle.Critical, "Number too large")
         End If
+        If opt_Option_3.Checked = True Then
+            MsgBox("Number too large" & vbCrLf & "Maximum Number: 768,614,336,404,564", MsgBoxStyle.Critical, "Number too large")
+        End If
+        If opt_Option_4.Checked = True Then
+            MsgBox("Number too large" & vbCrLf & "Maximum Number: " & Format(922337203685477 / (NumericUpDown1.Value / 100 + 1), "###,###,###,###,##0"), MsgBoxStyle.Critical, "Number too large")
+        End If
     End Sub
 
 

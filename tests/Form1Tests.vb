@@ -71,10 +71,13 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData("btn_Add_GST", "838,488,366,986,797")>
-    <InlineData("btn_Subtract_GST", "922,337,203,685,477")>
-    Public Sub Calculate_InputThatIsNoNumberShowsNumberTooLarge(button As String, maximum As String)
+    <InlineData("btn_Add_GST", "opt_Option_1", "838,488,366,986,797")>
+    <InlineData("btn_Add_GST", "opt_Option_3", "768,614,336,404,564")>
+    <InlineData("btn_Add_GST", "opt_Option_4", "913,205,152,163,839")>
+    <InlineData("btn_Subtract_GST", "opt_Option_1", "922,337,203,685,477")>
+    Public Sub Calculate_InputThatIsNoNumberShowsNumberTooLarge(button As String, rateOption As String, maximum As String)
         Using form = ShowForm1()
+            Find(Of RadioButton)(form, rateOption).Checked = True
             ' The message box is modal: the timer ticks inside its loop, reads its text and closes it.
             Dim message As String = Nothing
             Dim timer As New Timer() With {.Interval = 100}
